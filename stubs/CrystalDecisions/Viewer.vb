@@ -1,6 +1,5 @@
 ' Stand-in for the Crystal Reports runtime (Windows Forms viewer): shows the rows of the first table
 ' of its report's data source in a read-only grid; a report without a data source shows no rows.
-Imports System.Windows.Forms
 
 Namespace CrystalDecisions.Windows.Forms
 
