@@ -7,7 +7,7 @@ Public Class studentForm
 
     End Sub
 
-    Private Sub studentReportForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub studentForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 End Class
