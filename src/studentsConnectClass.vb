@@ -1,9 +1,9 @@
 Public Class studentsConnectClass
     Function getTheData() As DataSet
         ' Each call builds and fills a new dataset, separate from the form's.
-        Dim s As New BBAStudentsDataSetTableAdapters.StudentsTableAdapter()
+        Dim adapter As New BBAStudentsDataSetTableAdapters.StudentsTableAdapter()
         Dim ds As New BBAStudentsDataSet()
-        s.Fill(ds.Students)
+        adapter.Fill(ds.Students)
         Return ds
 
     End Function
